@@ -106,9 +106,9 @@ Public Class Form1
             txtLockbackground.Text = strPath & "LockBackground.png"
         End If
         pb.Value = 40
-        If IO.File.Exists(strPath & "SMSBackGround.png") = True Then
-            Call PictureBox5.Load(strPath & "SMSBackGround.png")
-            txtSMSBackground.Text = strPath & "SMSBackGround.png"
+        If IO.File.Exists(strPath & "SMSBackground.png") = True Then
+            Call PictureBox5.Load(strPath & "SMSBackground.png")
+            txtSMSBackground.Text = strPath & "SMSBackground.png"
         End If
         pb.Value = 60
         If IO.File.Exists(strPath & "StatusBar.png") = True Then
@@ -126,6 +126,8 @@ Public Class Form1
             Dim intcounter As Integer
             Dim lo As String
             For intcounter = 0 To x.Length - 1
+                ' Named as Save names it, whichever separator GetFiles joined the name with.
+                x(intcounter) = strPath & "Icons\" & IO.Path.GetFileName(x(intcounter))
                 Dim ok As String = x.GetValue(intcounter)
                 lo = x.GetValue(intcounter)
                 ' A text compare is used, so ".PNG" matches as well. Files without ".png" in the
