@@ -235,18 +235,18 @@ Public Class Form2
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
             PB.Value = 29
-            ' FSO_1 takes the first Wi-Fi image, like FSO_0. FSO_2 takes the second and FSO_3 the
+            ' FSO_N takes Wi-Fi image N+1, like Default_N: FSO_1 the second, FSO_2 the third and FSO_3 the
             ' fourth.
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak")
-            If txtWIFI1.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png" Then
-                File.Copy((txtWIFI1.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
+            If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png" Then
+                File.Copy((txtWIFI2.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
                 File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak")
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
             PB.Value = 30
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak")
-            If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png" Then
-                File.Copy((txtWIFI2.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
+            If txtWIFI3.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png" Then
+                File.Copy((txtWIFI3.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
                 File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak")
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
@@ -378,6 +378,8 @@ Public Class Form2
             PB.Value = 100
             dir = Directory.GetFiles(fPath & "Bundles\com.apple.springboard")
             For i As Integer = 0 To dir.Length - 1
+                ' Named as Save names it, whichever separator GetFiles joined the name with.
+                dir(i) = fPath & "Bundles\com.apple.springboard\" & Path.GetFileName(dir(i))
                 ' CompareMethod.Text makes the match case-insensitive, so "batterybg" and ".PNG"
                 ' match too.
                 If InStr(dir(i), "BatteryBG", CompareMethod.Text) > 0 Then
