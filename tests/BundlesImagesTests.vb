@@ -25,10 +25,6 @@ Public Class BundlesImagesTests
                 (f.butsieltn, f.Button13, f.PictureBox7, f.txtSilent), (f.buttspeaker, f.Button15, f.PictureBox8, f.txtSpeaker)}
     End Function
 
-    Private Function Items(list As ListBox) As String()
-        Return Read(Function() list.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
-    End Function
-
     ''' <summary>Add Image with the number the prompt suggests, which it returns.</summary>
     Private Function AddImage(path As String) As String
         Dim r = Begin(Sub() f.Button18.PerformClick())

@@ -47,9 +47,12 @@ Public Class LauncherTests
             Dim search = Tool("xdotool", "search --sync --name ""Theme Creator""", display, True)
             Assert.True(search.WaitForExit(60000), "the launcher did not show")
             Dim window = search.StandardOutput.ReadLine()
-            Threading.Thread.Sleep(1000)
-            Tool("xdotool", "key --window " & window & " alt+F4", display).WaitForExit()
-            Assert.True(app.WaitForExit(30000), "the program did not end")
+            ' A key pressed before the window is ready is lost, so it is pressed again until the program ends.
+            For attempt = 1 To 10
+                Tool("xdotool", "key --window " & window & " alt+F4", display).WaitForExit()
+                If app.WaitForExit(3000) Then Exit For
+            Next
+            Assert.True(app.HasExited, "the program did not end")
             Assert.Equal(0, app.ExitCode)
         Finally
             wm.Kill()

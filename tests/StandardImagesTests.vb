@@ -23,10 +23,6 @@ Public Class StandardImagesTests
                 (f.Button10, f.Button9, f.PictureBox5, f.txtSMSBackground)}
     End Function
 
-    Private Function Items(list As ListBox) As String()
-        Return Read(Function() list.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
-    End Function
-
     Private Sub AddIcon(path As String, name As String)
         Dim r = Begin(Sub() f.Button11.PerformClick())
         Answer(path, "Open")

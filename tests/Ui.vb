@@ -67,6 +67,11 @@ Public Module Ui
         Return CType(Launcher.Invoke(f), T)
     End Function
 
+    ''' <summary>What a list box holds.</summary>
+    Public Function Items(list As ListBox) As String()
+        Return Read(Function() list.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
+    End Function
+
     ''' <summary>Starts an action that opens dialogs; Done waits for it to end.</summary>
     Public Function Begin(action As Action) As IAsyncResult
         Return Launcher.BeginInvoke(action)
