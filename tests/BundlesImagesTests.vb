@@ -102,26 +102,12 @@ Public Class BundlesImagesTests
 
     <Fact>
     Public Sub ChangeImageShowsTheChosenPictureAndKeepsItsPath()
-        For i = 0 To 7
-            Dim chosen = Png(10 + i, 30)
-            ChooseFile(Slots()(i).Change, chosen)
-            Assert.Equal(New Drawing.Size(10 + i, 30), Read(Function() Slots()(i).Picture.Image.Size))
-            Assert.Equal(chosen, Read(Function() Slots()(i).Path.Text))
-            ChooseFile(Slots()(i).Change, Nothing)
-            Assert.Equal(New Drawing.Size(10 + i, 30), Read(Function() Slots()(i).Picture.Image.Size))
-            Assert.Equal(chosen, Read(Function() Slots()(i).Path.Text))
-        Next
+        CheckChangeImage(Slots())
     End Sub
 
     <Fact>
     Public Sub NoImagePutsTheBuiltInPictureBackAndEmptiesThePath()
-        Dim builtIn = {Resources.WIFI4, Resources.WIFI1, Resources.WIFI2, Resources.WIFI3, Resources.Ring, Resources.Mute, Resources.Silent, Resources.Speaker}
-        For i = 0 To 7
-            ChooseFile(Slots()(i).Change, Png(10 + i, 30))
-            Run(Sub() Slots()(i).NoImage.PerformClick())
-            Assert.Equal(builtIn(i).Size, Read(Function() Slots()(i).Picture.Image.Size))
-            Assert.Equal("", Read(Function() Slots()(i).Path.Text))
-        Next
+        CheckNoImage(Slots(), {Resources.WIFI4, Resources.WIFI1, Resources.WIFI2, Resources.WIFI3, Resources.Ring, Resources.Mute, Resources.Silent, Resources.Speaker})
     End Sub
 
     <Fact>
@@ -139,10 +125,7 @@ Public Class BundlesImagesTests
         AddImage(Png(264, 129))
         Dim second = Png(200, 100)
         AddImage(second)
-        Dim r = Begin(Sub() f.Button17.PerformClick())
-        Assert.Contains("Select Item in the List.", MessageText())
-        Answer(Nothing, "OK")
-        Done(r)
+        Assert.Contains("Select Item in the List.", Message(Sub() f.Button17.PerformClick()))
         Assert.Equal(2, Items(f.ListBox1).Length)
         Run(Sub() f.ListBox2.SelectedIndex = 0)
         Run(Sub() f.Button17.PerformClick())
@@ -152,9 +135,6 @@ Public Class BundlesImagesTests
 
     <Fact>
     Public Sub DonationShowsItsMessage()
-        Dim r = Begin(Sub() f.DonationToolStripMenuItem.PerformClick())
-        Assert.Contains("thankfull for every Donation", MessageText())
-        Answer(Nothing, "OK")
-        Done(r)
+        Assert.Contains("thankfull for every Donation", Message(Sub() f.DonationToolStripMenuItem.PerformClick()))
     End Sub
 End Class

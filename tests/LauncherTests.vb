@@ -25,10 +25,7 @@ Public Class LauncherTests
     <Fact>
     Public Sub BundlesImagesShowsTheDemoNoticeAndNothingElse()
         Dim before = Read(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList())
-        Dim r = Begin(Sub() Click(Launcher.Label4))
-        Assert.Contains("This is a Demo version", MessageText())
-        Answer(Nothing, "OK")
-        Done(r)
+        Assert.Contains("This is a Demo version", Message(Sub() Click(Launcher.Label4)))
         Assert.Equal(before, Read(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()))
         Assert.False(Read(Function() MyProject.Forms.Form2.Visible))
     End Sub

@@ -113,26 +113,12 @@ Public Class StandardImagesTests
 
     <Fact>
     Public Sub ChangeImageShowsTheChosenPictureAndKeepsItsPath()
-        For i = 0 To 4
-            Dim chosen = Png(10 + i, 30)
-            ChooseFile(Slots()(i).Change, chosen)
-            Assert.Equal(New Drawing.Size(10 + i, 30), Read(Function() Slots()(i).Picture.Image.Size))
-            Assert.Equal(chosen, Read(Function() Slots()(i).Path.Text))
-            ChooseFile(Slots()(i).Change, Nothing)
-            Assert.Equal(New Drawing.Size(10 + i, 30), Read(Function() Slots()(i).Picture.Image.Size))
-            Assert.Equal(chosen, Read(Function() Slots()(i).Path.Text))
-        Next
+        CheckChangeImage(Slots())
     End Sub
 
     <Fact>
     Public Sub NoImagePutsTheBuiltInPictureBackAndEmptiesThePath()
-        Dim builtIn = {Resources.Wallpaper, Resources.Lockbackground, Resources.Dock, Resources.Statusbar, Resources.SMSBackground}
-        For i = 0 To 4
-            ChooseFile(Slots()(i).Change, Png(10 + i, 30))
-            Run(Sub() Slots()(i).NoImage.PerformClick())
-            Assert.Equal(builtIn(i).Size, Read(Function() Slots()(i).Picture.Image.Size))
-            Assert.Equal("", Read(Function() Slots()(i).Path.Text))
-        Next
+        CheckNoImage(Slots(), {Resources.Wallpaper, Resources.Lockbackground, Resources.Dock, Resources.Statusbar, Resources.SMSBackground})
     End Sub
 
     <Fact>
@@ -149,10 +135,7 @@ Public Class StandardImagesTests
         AddIcon(Png(64, 64), "Mail")
         Dim phone = Png(32, 32)
         AddIcon(phone, "Phone")
-        Dim r = Begin(Sub() f.Button12.PerformClick())
-        Assert.Contains("Select Item in the List.", MessageText())
-        Answer(Nothing, "OK")
-        Done(r)
+        Assert.Contains("Select Item in the List.", Message(Sub() f.Button12.PerformClick()))
         Assert.Equal(2, Items(f.ListBox1).Length)
         Run(Sub() f.ListBox2.SelectedIndex = 0)
         Run(Sub() f.Button12.PerformClick())
@@ -162,9 +145,6 @@ Public Class StandardImagesTests
 
     <Fact>
     Public Sub DonationShowsItsMessage()
-        Dim r = Begin(Sub() f.DonationToolStripMenuItem.PerformClick())
-        Assert.Contains("thankfull for every Donation", MessageText())
-        Answer(Nothing, "OK")
-        Done(r)
+        Assert.Contains("thankfull for every Donation", Message(Sub() f.DonationToolStripMenuItem.PerformClick()))
     End Sub
 End Class

@@ -178,9 +178,41 @@ Public Module Ui
         Return Nothing
     End Function
 
-    ''' <summary>The texts that the message box on top holds.</summary>
-    Public Function MessageText() As String
+    ''' <summary>Runs an action that shows a message box, clicks its OK and returns the texts the box held.</summary>
+    Public Function Message(action As Action) As String
+        Dim r = Begin(action)
         Dim d = Dialog()
-        Return Read(Function() String.Join("|", d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(d)))))
+        Dim text = Read(Function() String.Join("|", d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(d)))))
+        Answer(Nothing, "OK")
+        Done(r)
+        Return text
     End Function
+
+    ''' <summary>
+    ''' Change Image on each slot shows the chosen picture and keeps its path; a cancelled dialog
+    ''' then changes neither.
+    ''' </summary>
+    Public Sub CheckChangeImage(slots As (Change As Button, NoImage As Button, Picture As PictureBox, Path As TextBox)())
+        For i = 0 To slots.Length - 1
+            Dim slot = slots(i)
+            Dim chosen = Png(10 + i, 30)
+            ChooseFile(slot.Change, chosen)
+            Assert.Equal(New Drawing.Size(10 + i, 30), Read(Function() slot.Picture.Image.Size))
+            Assert.Equal(chosen, Read(Function() slot.Path.Text))
+            ChooseFile(slot.Change, Nothing)
+            Assert.Equal(New Drawing.Size(10 + i, 30), Read(Function() slot.Picture.Image.Size))
+            Assert.Equal(chosen, Read(Function() slot.Path.Text))
+        Next
+    End Sub
+
+    ''' <summary>no Image on each slot, after a chosen picture, shows the built-in one and empties the path.</summary>
+    Public Sub CheckNoImage(slots As (Change As Button, NoImage As Button, Picture As PictureBox, Path As TextBox)(), builtIn As Drawing.Image())
+        For i = 0 To slots.Length - 1
+            Dim slot = slots(i)
+            ChooseFile(slot.Change, Png(10 + i, 30))
+            Run(Sub() slot.NoImage.PerformClick())
+            Assert.Equal(builtIn(i).Size, Read(Function() slot.Picture.Image.Size))
+            Assert.Equal("", Read(Function() slot.Path.Text))
+        Next
+    End Sub
 End Module
