@@ -88,16 +88,7 @@ Public Class BundlesImagesTests
         Assert.Equal({"BatteryBG_1", "BatteryBG_3"}, Items(f.ListBox2).OrderBy(Function(n) n))
         Assert.Equal(Items(f.ListBox2).Select(Function(n) theme & "\Bundles\com.apple.springboard\" & n & ".png"), Items(f.ListBox1))
 
-        ' Saving into the loaded folder keeps every file; saving elsewhere copies them all.
-        ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True)
-        For Each file In original
-            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key))
-        Next
-        Dim copy = NewFolder()
-        ChooseFolder(f.CreateSaveToolStripMenuItem, copy, closingMessage:=True)
-        For Each file In original
-            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key.Replace(theme, copy)))
-        Next
+        CheckSaveAfterLoad(f.CreateSaveToolStripMenuItem, theme, original)
     End Sub
 
     <Fact>

@@ -178,6 +178,22 @@ Public Module Ui
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' After a Load from the theme folder: saving into that folder keeps every file as it was,
+    ''' and saving into another folder copies them all.
+    ''' </summary>
+    Public Sub CheckSaveAfterLoad(save As ToolStripMenuItem, theme As String, original As Dictionary(Of String, Byte()))
+        ChooseFolder(save, theme, closingMessage:=True)
+        For Each file In original
+            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key))
+        Next
+        Dim copy = NewFolder()
+        ChooseFolder(save, copy, closingMessage:=True)
+        For Each file In original
+            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key.Replace(theme, copy)))
+        Next
+    End Sub
+
     ''' <summary>Runs an action that shows a message box, clicks its OK and returns the texts the box held.</summary>
     Public Function Message(action As Action) As String
         Dim r = Begin(action)
