@@ -169,8 +169,8 @@ Public Class Form1
 
 
     Private Sub CreateSaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateSaveToolStripMenuItem.Click
-        ' Any failing step is skipped and the next one runs. No error reaches the user, and the
-        ' closing message is shown either way.
+        ' Any failing step is skipped and the next one runs. A chosen image that could not be
+        ' copied sets failed, and the closing message then says so.
         On Error Resume Next
         g.Stop()
         FBD.SelectedPath = ""
@@ -180,6 +180,7 @@ Public Class Form1
         g.Play()
 
         Dim Pfad = FBD.SelectedPath
+        Dim failed As Boolean
 
         If Mid(Pfad, Len(Pfad), 1) <> "\" Then
             Pfad = Pfad & "\"
@@ -192,11 +193,13 @@ Public Class Form1
         pb.Value = 10
         ' The existing file is renamed to .bak first, so that copying the chosen image does not
         ' collide with it. Each image below follows the same three steps. With On Error Resume
-        ' Next, a missing target only makes this Move fail, and the next line runs anyway.
+        ' Next, a missing target only makes this Move fail, and the next line runs anyway. The
+        ' .bak is deleted only once the copy is in place; else it is moved back, so a slot with
+        ' no image, or whose copy fails, keeps the folder's file.
         IO.File.Move(Pfad & "Wallpaper.png", Pfad & "Wallpaper.png.bak")
         If txtWallPaper.Text <> Pfad & "Wallpaper.png" Then
             IO.File.Copy(txtWallPaper.Text, Pfad & "Wallpaper.png")
-            IO.File.Delete(Pfad & "Wallpaper.png.bak")
+            If IO.File.Exists(Pfad & "Wallpaper.png") Then IO.File.Delete(Pfad & "Wallpaper.png.bak") Else IO.File.Move(Pfad & "Wallpaper.png.bak", Pfad & "Wallpaper.png") : failed = failed Or txtWallPaper.Text <> ""
         Else
             ' The text box already names the target file, which has just been moved aside. Moving
             ' the .bak back keeps that file in place.
@@ -206,7 +209,7 @@ Public Class Form1
         IO.File.Move(Pfad & "LockBackground.png", Pfad & "LockBackground.png.bak")
         If txtLockbackground.Text <> Pfad & "LockBackground.png" Then
             IO.File.Copy(txtLockbackground.Text, Pfad & "LockBackground.png")
-            IO.File.Delete(Pfad & "LockBackground.png.bak")
+            If IO.File.Exists(Pfad & "LockBackground.png") Then IO.File.Delete(Pfad & "LockBackground.png.bak") Else IO.File.Move(Pfad & "LockBackground.png.bak", Pfad & "LockBackground.png") : failed = failed Or txtLockbackground.Text <> ""
         Else
             IO.File.Move(Pfad & "LockBackground.png.bak", Pfad & "LockBackground.png")
         End If
@@ -214,7 +217,7 @@ Public Class Form1
         IO.File.Move(Pfad & "SMSBackground.png", Pfad & "SMSBackground.png.bak")
         If Pfad & "SMSBackground.png" <> txtSMSBackground.Text Then
             IO.File.Copy(txtSMSBackground.Text, Pfad & "SMSBackground.png")
-            IO.File.Delete(Pfad & "SMSBackground.png.bak")
+            If IO.File.Exists(Pfad & "SMSBackground.png") Then IO.File.Delete(Pfad & "SMSBackground.png.bak") Else IO.File.Move(Pfad & "SMSBackground.png.bak", Pfad & "SMSBackground.png") : failed = failed Or txtSMSBackground.Text <> ""
         Else
             IO.File.Move(Pfad & "SMSBackground.png.bak", Pfad & "SMSBackground.png")
         End If
@@ -222,7 +225,7 @@ Public Class Form1
         IO.File.Move(Pfad & "Dock.png", Pfad & "Dock.png.bak")
         If Pfad & "Dock.png" <> txtDock.Text Then
             IO.File.Copy(txtDock.Text, Pfad & "Dock.png")
-            IO.File.Delete(Pfad & "Dock.png.bak")
+            If IO.File.Exists(Pfad & "Dock.png") Then IO.File.Delete(Pfad & "Dock.png.bak") Else IO.File.Move(Pfad & "Dock.png.bak", Pfad & "Dock.png") : failed = failed Or txtDock.Text <> ""
         Else
             IO.File.Move(Pfad & "Dock.png.bak", Pfad & "Dock.png")
         End If
@@ -230,7 +233,7 @@ Public Class Form1
         IO.File.Move(Pfad & "StatusBar.png", Pfad & "StatusBar.png.bak")
         If Pfad & "StatusBar.png" <> txtStatusbar.Text Then
             IO.File.Copy(txtStatusbar.Text, Pfad & "StatusBar.png")
-            IO.File.Delete(Pfad & "StatusBar.png.bak")
+            If IO.File.Exists(Pfad & "StatusBar.png") Then IO.File.Delete(Pfad & "StatusBar.png.bak") Else IO.File.Move(Pfad & "StatusBar.png.bak", Pfad & "StatusBar.png") : failed = failed Or txtStatusbar.Text <> ""
         Else
             IO.File.Move(Pfad & "StatusBar.png.bak", Pfad & "StatusBar.png")
         End If
@@ -240,17 +243,17 @@ Public Class Form1
             ' ListBox1 holds the full source paths and ListBox2 the app names, with the same index
             ' for both lists. Each icon is saved as Icons\<name>.png.
             IO.File.Move(Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png", Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png" & ".bak")
-            If ListBox1.Items(y) <> Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png" Then
+            If StrComp(ListBox1.Items(y), Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png", CompareMethod.Text) <> 0 Then
                 IO.File.Copy(ListBox1.Items(y), Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png")
-                IO.File.Delete(Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png" & ".bak")
+                If IO.File.Exists(Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png") Then IO.File.Delete(Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png" & ".bak") Else IO.File.Move(Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png" & ".bak", Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png") : failed = True
             Else
-                ' In this branch ListBox1.Items(y) equals the target path, so the backup returns
-                ' to its own name.
+                ' In this branch ListBox1.Items(y) names the target file, case aside, so the backup
+                ' returns to its own name.
                 IO.File.Move(Pfad & "Icons\" & ListBox2.Items.Item(y) & ".png" & ".bak", ListBox1.Items(y))
             End If
         Next
         pb.Value = 100
-        MsgBox("Your Theme has been created to '" & Pfad & "'", MsgBoxStyle.Information)
+        If failed Then MsgBox("Not every image could be copied to '" & Pfad & "'", MsgBoxStyle.Exclamation) Else MsgBox("Your Theme has been created to '" & Pfad & "'", MsgBoxStyle.Information)
         pb.Value = 0
     End Sub
 
@@ -276,7 +279,7 @@ Public Class Form1
         ' This runs before the ListBox2 removal because that removal changes SelectedIndex. Both
         ' lists lose the same index and stay aligned.
         Call ListBox1.Items.RemoveAt(ListBox2.SelectedIndex)
-        Call ListBox2.Items.Remove(ListBox2.SelectedItem)
+        Call ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
     End Sub
 
     Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click

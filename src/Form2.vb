@@ -12,7 +12,7 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        If Mid(strPath, Len(strPath) - 1, 1) <> "\" Then
+        If Mid(strPath, Len(strPath), 1) <> "\" Then
             strPath = strPath & "\"
         End If
         g.Dispose()
@@ -157,11 +157,12 @@ Public Class Form2
         ' ListBox1 is trimmed first, by index, because removing the item from ListBox2 first would
         ' change SelectedIndex and break the pairing.
         ListBox1.Items.RemoveAt(ListBox2.SelectedIndex)
-        ListBox2.Items.Remove(ListBox2.SelectedItem)
+        ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
     End Sub
 
     Private Sub CreateSaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CreateSaveToolStripMenuItem.Click
         Dim fPath As String
+        Dim failed As Boolean
         ' From here on, any failing statement is skipped and the next one runs. The steps below
         ' depend on that. For example, in a new folder the first Move has no file to rename and
         ' fails, and the Copy then creates the target.
@@ -177,7 +178,7 @@ Public Class Form2
             g.Stream = My.Resources.whip2
             g.Play()
             fPath = .SelectedPath
-            If Mid(fPath, Len(fPath) - 1, 1) <> "\" Then fPath = fPath & "\"
+            If Mid(fPath, Len(fPath), 1) <> "\" Then fPath = fPath & "\"
             fPath = fPath
             'Bundles
             Directory.CreateDirectory(fPath & "Bundles")
@@ -190,37 +191,38 @@ Public Class Form2
             'WIFI 1 2 3 4
             PB.Value = 5
             ' Each slot follows the same order. The current file is renamed to .bak. The new file
-            ' is copied in only when the chosen path differs from the target, and then the .bak is
-            ' deleted. Otherwise the .bak is moved back. After a Load, the text box holds the
-            ' target path itself. The rename makes that path vanish, so the copy is skipped and
-            ' the original is restored.
+            ' is copied in only when the chosen path differs from the target, and the .bak is
+            ' deleted once the copy is in place. Otherwise the .bak is moved back, and a chosen
+            ' image that could not be copied sets failed for the closing message. After a Load,
+            ' the text box holds the target path itself. The rename makes that path vanish, so
+            ' the copy is skipped and the original is restored.
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png.bak")
             ' This is an exact string comparison. A path to the same file that differs in case or
             ' separators counts as a different file.
             If txtWIFI1.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png" Then
                 File.Copy((txtWIFI1.Text), fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png.bak") Else failed = failed Or txtWIFI1.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png")
             PB.Value = 10
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak")
             If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png" Then
                 File.Copy((txtWIFI2.Text), fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak") Else failed = failed Or txtWIFI2.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png")
             PB.Value = 15
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak")
             If txtWIFI3.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png" Then
                 File.Copy((txtWIFI3.Text), fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak") Else failed = failed Or txtWIFI3.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png")
             PB.Value = 20
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak")
             If txtWIFI4.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png" Then
                 File.Copy((txtWIFI4.Text), fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak") Else failed = failed Or txtWIFI4.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png")
             PB.Value = 25
@@ -231,7 +233,7 @@ Public Class Form2
             ' target, so the FSO files are always rewritten from the Wi-Fi images.
             If txtWIFI1.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png" Then
                 File.Copy((txtWIFI1.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak") Else failed = failed Or txtWIFI1.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
             PB.Value = 29
@@ -240,21 +242,21 @@ Public Class Form2
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak")
             If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png" Then
                 File.Copy((txtWIFI2.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak") Else failed = failed Or txtWIFI2.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
             PB.Value = 30
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak")
             If txtWIFI3.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png" Then
                 File.Copy((txtWIFI3.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak") Else failed = failed Or txtWIFI3.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
             PB.Value = 40
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak")
             If txtWIFI4.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png" Then
                 File.Copy((txtWIFI4.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak") Else failed = failed Or txtWIFI4.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png")
             PB.Value = 50
@@ -263,7 +265,7 @@ Public Class Form2
             File.Move(fPath & "Bundles\com.apple.springboard\" & "ring.png", fPath & "Bundles\com.apple.springboard\" & "ring.png.bak")
             If txtRing.Text <> fPath & "Bundles\com.apple.springboard\" & "ring.png" Then
                 File.Copy((txtRing.Text), fPath & "Bundles\com.apple.springboard\" & "ring.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "ring.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "ring.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "ring.png.bak") Else failed = failed Or txtRing.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "ring.png.bak", fPath & "Bundles\com.apple.springboard\" & "ring.png")
             PB.Value = 60
@@ -272,7 +274,7 @@ Public Class Form2
             File.Move(fPath & "Bundles\com.apple.springboard\" & "mute.png", fPath & "Bundles\com.apple.springboard\" & "mute.png.bak")
             If txtMute.Text <> fPath & "Bundles\com.apple.springboard\" & "mute.png" Then
                 File.Copy((txtMute.Text), fPath & "Bundles\com.apple.springboard\" & "mute.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "mute.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "mute.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "mute.png.bak") Else failed = failed Or txtMute.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "mute.png.bak", fPath & "Bundles\com.apple.springboard\" & "mute.png")
             PB.Value = 70
@@ -281,7 +283,7 @@ Public Class Form2
             File.Move(fPath & "Bundles\com.apple.springboard\" & "silent.png", fPath & "Bundles\com.apple.springboard\" & "silent.png.bak")
             If txtSilent.Text <> fPath & "Bundles\com.apple.springboard\" & "silent.png" Then
                 File.Copy((txtSilent.Text), fPath & "Bundles\com.apple.springboard\" & "silent.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "silent.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "silent.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "silent.png.bak") Else failed = failed Or txtSilent.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "silent.png.bak", fPath & "Bundles\com.apple.springboard\" & "silent.png")
             PB.Value = 80
@@ -290,7 +292,7 @@ Public Class Form2
             File.Move(fPath & "Bundles\com.apple.springboard\" & "speaker.png", fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak")
             If txtSpeaker.Text <> fPath & "Bundles\com.apple.springboard\" & "speaker.png" Then
                 File.Copy((txtSpeaker.Text), fPath & "Bundles\com.apple.springboard\" & "speaker.png")
-                File.Delete(fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak")
+                If File.Exists(fPath & "Bundles\com.apple.springboard\" & "speaker.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak") Else failed = failed Or txtSpeaker.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak", fPath & "Bundles\com.apple.springboard\" & "speaker.png")
             PB.Value = 90
@@ -301,14 +303,14 @@ Public Class Form2
                 File.Move(fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png", fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png.bak")
                 ' The same rename, copy and restore order as the fixed slots. A battery entry
                 ' loaded from this folder compares equal and is kept as is.
-                If (fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png" <> ListBox1.Items(i)) Then
+                If StrComp(fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png", ListBox1.Items(i), CompareMethod.Text) <> 0 Then
                     File.Copy(ListBox1.Items(i), fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png")
-                    File.Delete(fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png.bak")
+                    If File.Exists(fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png.bak") Else failed = True
                 End If
                 File.Move(fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png.bak", fPath & "Bundles\com.apple.springboard\" & ListBox2.Items(i) & ".png")
             Next
             PB.Value = 100
-            MsgBox("Your Theme has been created to '" & fPath & "'", MsgBoxStyle.Information)
+            If failed Then MsgBox("Not every image could be copied to '" & fPath & "'", MsgBoxStyle.Exclamation) Else MsgBox("Your Theme has been created to '" & fPath & "'", MsgBoxStyle.Information)
             PB.Value = 0
         End With
     End Sub
@@ -333,7 +335,7 @@ Public Class Form2
             Dim dir() As String
             fPath = .SelectedPath
             PB.Value = 20
-            If Mid(fPath, Len(fPath) - 1, 1) <> "\" Then fPath = fPath & "\"
+            If Mid(fPath, Len(fPath), 1) <> "\" Then fPath = fPath & "\"
             If File.Exists(fPath & "Bundles\com.apple.springboard\Default_0_AirPort.png") Then
                 PictureBox1.Load(fPath & "Bundles\com.apple.springboard\Default_0_AirPort.png")
                 txtWIFI1.Text = fPath & "Bundles\com.apple.springboard\Default_0_AirPort.png"
@@ -383,9 +385,9 @@ Public Class Form2
                 ' CompareMethod.Text makes the match case-insensitive, so "batterybg" and ".PNG"
                 ' match too.
                 If InStr(dir(i), "BatteryBG", CompareMethod.Text) > 0 Then
-                    ListBox1.Items.Add(dir(i))
                     Dim tt As String = dir(i)
                     If InStr(tt, ".png", CompareMethod.Text) > 0 Then
+                        ListBox1.Items.Add(dir(i))
                         ' Strips everything up to each backslash until only the file name is left,
                         ' then cuts it before ".png". For example,
                         ' "C:\T\Bundles\com.apple.springboard\BatteryBG_3.png" becomes

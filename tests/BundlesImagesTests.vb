@@ -25,13 +25,13 @@ Public Class BundlesImagesTests
                 (f.butsieltn, f.Button13, f.PictureBox7, f.txtSilent), (f.buttspeaker, f.Button15, f.PictureBox8, f.txtSpeaker)}
     End Function
 
-    ''' <summary>Add Image with the number the prompt suggests, which it returns.</summary>
-    Private Function AddImage(path As String) As String
+    ''' <summary>Add Image with the given number, or the one the prompt suggests, which it returns.</summary>
+    Private Function AddImage(path As String, Optional number As String = Nothing) As String
         Dim r = Begin(Sub() f.Button18.PerformClick())
         Answer(path, "Open")
         Dim d = Dialog()
         Dim suggested = Read(Function() d.Controls.OfType(Of TextBox)().Single().Text)
-        Answer(Nothing, "OK")
+        Answer(number, "OK")
         Done(r)
         Return suggested
     End Function
@@ -64,6 +64,37 @@ Public Class BundlesImagesTests
             Assert.Equal(IO.File.ReadAllBytes(batteries(1)), IO.File.ReadAllBytes(IO.Path.Combine(springboard, "BatteryBG_2.png")))
             Assert.Empty(IO.Directory.GetFiles(springboard, "*.bak"))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub CreateSaveKeepsTheImagesItCannotReplaceAndSaysSo()
+        Dim theme = NewFolder()
+        Dim springboard = IO.Path.Combine(theme, "Bundles", "com.apple.springboard")
+        IO.Directory.CreateDirectory(springboard)
+        For Each name In Targets(0).Concat({"ring.png", "mute.png", "BatteryBG_1.png"})
+            IO.File.Copy(Png(10, 20), IO.Path.Combine(springboard, name))
+        Next
+        Dim original = IO.Directory.GetFiles(springboard).ToDictionary(Function(p) p, Function(p) IO.File.ReadAllBytes(p))
+        Dim check = Sub()
+                        For Each file In original
+                            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key))
+                        Next
+                        Assert.Empty(IO.Directory.GetFiles(springboard, "*.bak"))
+                    End Sub
+
+        ' No image chosen: the folder's images stay.
+        Assert.Contains("has been created", ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True))
+        check()
+
+        ' Chosen images gone before the save: the folder's images stay and the message says so.
+        Dim mute = Png(12, 20)
+        Dim battery = Png(264, 129)
+        ChooseFile(f.butmute, mute)
+        AddImage(battery)
+        IO.File.Delete(mute)
+        IO.File.Delete(battery)
+        Assert.DoesNotContain("has been created", ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True))
+        check()
     End Sub
 
     <Fact>
@@ -118,6 +149,12 @@ Public Class BundlesImagesTests
         AddImage(second)
         Assert.Contains("Select Item in the List.", Message(Sub() f.Button17.PerformClick()))
         Assert.Equal(2, Items(f.ListBox1).Length)
+        ' The selected entry goes, not an earlier one of the same name.
+        AddImage(Png(100, 50), "1")
+        Run(Sub() f.ListBox2.SelectedIndex = 2)
+        Run(Sub() f.Button17.PerformClick())
+        Assert.Equal({"BatteryBG_1", "BatteryBG_2"}, Items(f.ListBox2))
+        Assert.Equal(second, Items(f.ListBox1)(1))
         Run(Sub() f.ListBox2.SelectedIndex = 0)
         Run(Sub() f.Button17.PerformClick())
         Assert.Equal({second}, Items(f.ListBox1))

@@ -94,13 +94,15 @@ Public Module Ui
         Done(r)
     End Sub
 
-    ''' <summary>Clicks the menu item, then answers the folder dialog and the closing message box.</summary>
-    Public Sub ChooseFolder(item As ToolStripMenuItem, path As String, Optional closingMessage As Boolean = False)
+    ''' <summary>Clicks the menu item, then answers the folder dialog and the closing message box, whose texts it returns.</summary>
+    Public Function ChooseFolder(item As ToolStripMenuItem, path As String, Optional closingMessage As Boolean = False) As String
         Dim r = Begin(Sub() item.PerformClick())
         AnswerFolder(path)
-        If closingMessage Then Answer(Nothing, "OK")
+        Dim text As String = Nothing
+        If closingMessage Then text = Acknowledge()
         Done(r)
-    End Sub
+        Return text
+    End Function
 
     Private Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "dwThemeiPhone.Tests." & Process.GetCurrentProcess().Id)
 
@@ -197,10 +199,16 @@ Public Module Ui
     ''' <summary>Runs an action that shows a message box, clicks its OK and returns the texts the box held.</summary>
     Public Function Message(action As Action) As String
         Dim r = Begin(action)
+        Dim text = Acknowledge()
+        Done(r)
+        Return text
+    End Function
+
+    ''' <summary>Clicks OK on the message box now showing and returns the texts it held.</summary>
+    Private Function Acknowledge() As String
         Dim d = Dialog()
         Dim text = Read(Function() String.Join("|", d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(d)))))
         Answer(Nothing, "OK")
-        Done(r)
         Return text
     End Function
 
