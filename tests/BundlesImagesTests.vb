@@ -74,27 +74,14 @@ Public Class BundlesImagesTests
         For Each name In Targets(0).Concat({"ring.png", "mute.png", "BatteryBG_1.png"})
             IO.File.Copy(Png(10, 20), IO.Path.Combine(springboard, name))
         Next
-        Dim original = IO.Directory.GetFiles(springboard).ToDictionary(Function(p) p, Function(p) IO.File.ReadAllBytes(p))
-        Dim check = Sub()
-                        For Each file In original
-                            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key))
-                        Next
-                        Assert.Empty(IO.Directory.GetFiles(springboard, "*.bak"))
-                    End Sub
-
-        ' No image chosen: the folder's images stay.
-        Assert.Contains("has been created", ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True))
-        check()
-
-        ' Chosen images gone before the save: the folder's images stay and the message says so.
         Dim mute = Png(12, 20)
         Dim battery = Png(264, 129)
-        ChooseFile(f.butmute, mute)
-        AddImage(battery)
-        IO.File.Delete(mute)
-        IO.File.Delete(battery)
-        Assert.DoesNotContain("has been created", ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True))
-        check()
+        CheckSaveKeepsWhatItCannotReplace(f.CreateSaveToolStripMenuItem, theme, Sub()
+                                                                                     ChooseFile(f.butmute, mute)
+                                                                                     AddImage(battery)
+                                                                                     IO.File.Delete(mute)
+                                                                                     IO.File.Delete(battery)
+                                                                                 End Sub)
     End Sub
 
     <Fact>

@@ -81,27 +81,14 @@ Public Class StandardImagesTests
         IO.File.Copy(Png(10, 20), IO.Path.Combine(theme, "Wallpaper.png"))
         IO.File.Copy(Png(11, 20), IO.Path.Combine(theme, "Dock.png"))
         IO.File.Copy(Png(64, 64), IO.Path.Combine(theme, "Icons", "Mail.png"))
-        Dim original = IO.Directory.GetFiles(theme, "*", IO.SearchOption.AllDirectories).ToDictionary(Function(p) p, Function(p) IO.File.ReadAllBytes(p))
-        Dim check = Sub()
-                        For Each file In original
-                            Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key))
-                        Next
-                        Assert.Empty(IO.Directory.GetFiles(theme, "*.bak", IO.SearchOption.AllDirectories))
-                    End Sub
-
-        ' No image chosen: the folder's images stay.
-        Assert.Contains("has been created", ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True))
-        check()
-
-        ' Chosen images gone before the save: the folder's images stay and the message says so.
         Dim dock = Png(12, 20)
         Dim icon = Png(32, 32)
-        ChooseFile(f.Button6, dock)
-        AddIcon(icon, "Mail")
-        IO.File.Delete(dock)
-        IO.File.Delete(icon)
-        Assert.DoesNotContain("has been created", ChooseFolder(f.CreateSaveToolStripMenuItem, theme, closingMessage:=True))
-        check()
+        CheckSaveKeepsWhatItCannotReplace(f.CreateSaveToolStripMenuItem, theme, Sub()
+                                                                                     ChooseFile(f.Button6, dock)
+                                                                                     AddIcon(icon, "Mail")
+                                                                                     IO.File.Delete(dock)
+                                                                                     IO.File.Delete(icon)
+                                                                                 End Sub)
     End Sub
 
     <Fact>

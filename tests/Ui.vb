@@ -196,6 +196,24 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Saving into a theme folder keeps the folder's images that it cannot replace: with no image
+    ''' chosen, which it reports as created, and with chosen images that are gone before the
+    ''' save (choose picks them and deletes them), which it reports as not all copied.
+    ''' </summary>
+    Public Sub CheckSaveKeepsWhatItCannotReplace(save As ToolStripMenuItem, theme As String, choose As Action)
+        Dim original = IO.Directory.GetFiles(theme, "*", IO.SearchOption.AllDirectories).ToDictionary(Function(p) p, Function(p) IO.File.ReadAllBytes(p))
+        For Each pass In {"no image", "gone"}
+            If pass = "gone" Then choose()
+            Dim text = ChooseFolder(save, theme, closingMessage:=True)
+            If pass = "gone" Then Assert.DoesNotContain("has been created", text) Else Assert.Contains("has been created", text)
+            For Each file In original
+                Assert.Equal(file.Value, IO.File.ReadAllBytes(file.Key))
+            Next
+            Assert.Empty(IO.Directory.GetFiles(theme, "*.bak", IO.SearchOption.AllDirectories))
+        Next
+    End Sub
+
     ''' <summary>Runs an action that shows a message box, clicks its OK and returns the texts the box held.</summary>
     Public Function Message(action As Action) As String
         Dim r = Begin(action)
