@@ -11,7 +11,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        g.Dispose()
+        Sound.Dispose()
         PictureBox1.Image = My.Resources.Wallpaper
         If Mid(strPath, Len(strPath), 1) <> "\" Then
             strPath = strPath & "\"
@@ -79,13 +79,13 @@ Public Class Form1
     Private Sub LoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem.Click
         ' A file that cannot be read is passed over, and loading continues with the next one.
         On Error Resume Next
-        g.Stop()
+        Sound.Stop()
         ' The path is cleared first, so an empty path after the dialog means it was cancelled.
         FBD.SelectedPath = ""
         FBD.ShowDialog()
         If FBD.SelectedPath = "" Then Exit Sub
-        g.Stream = My.Resources.whip2()
-        g.Play()
+        Sound.Stream = My.Resources.whip2()
+        Sound.Play()
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
         ' This local hides the form-level strPath for this handler.
@@ -172,12 +172,12 @@ Public Class Form1
         ' Any failing step is skipped and the next one runs. A chosen image that could not be
         ' copied sets failed, and the closing message then says so.
         On Error Resume Next
-        g.Stop()
+        Sound.Stop()
         FBD.SelectedPath = ""
         FBD.ShowDialog()
         If FBD.SelectedPath = "" Then Exit Sub
-        g.Stream = My.Resources.whip2()
-        g.Play()
+        Sound.Stream = My.Resources.whip2()
+        Sound.Play()
 
         Dim Pfad = FBD.SelectedPath
         Dim failed As Boolean

@@ -15,7 +15,7 @@ Public Class Form2
         If Mid(strPath, Len(strPath), 1) <> "\" Then
             strPath = strPath & "\"
         End If
-        g.Dispose()
+        Sound.Dispose()
     End Sub
 
     ''' <summary>
@@ -167,7 +167,7 @@ Public Class Form2
         ' depend on that. For example, in a new folder the first Move has no file to rename and
         ' fails, and the Copy then creates the target.
         On Error Resume Next
-        g.Stop()
+        Sound.Stop()
         With FBD
             ' Reset so that a cancelled dialog leaves an empty path, which is the only cancel
             ' check.
@@ -175,8 +175,8 @@ Public Class Form2
             .ShowDialog()
             If .SelectedPath = "" Then Exit Sub
 
-            g.Stream = My.Resources.whip2
-            g.Play()
+            Sound.Stream = My.Resources.whip2
+            Sound.Play()
             fPath = .SelectedPath
             If Mid(fPath, Len(fPath), 1) <> "\" Then fPath = fPath & "\"
             fPath = fPath
@@ -320,14 +320,14 @@ Public Class Form2
         ' As in saving, failures are skipped statement by statement, so a missing file or folder
         ' does not stop the rest of the load.
         On Error Resume Next
-        g.Stop()
+        Sound.Stop()
         With FBD
             .SelectedPath = ""
             .ShowDialog()
             If .SelectedPath = "" Then Exit Sub
 
-            g.Stream = My.Resources.whip2
-            g.Play()
+            Sound.Stream = My.Resources.whip2
+            Sound.Play()
             ' Cleared first so that battery entries from an earlier theme do not mix with this
             ' folder's entries.
             ListBox1.Items.Clear()

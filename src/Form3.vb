@@ -17,18 +17,18 @@ Public Class Form3
     Private Sub Form3_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Switched is cleared on every activation, so the sound plays only once after a switch.
         If Switched = True Then
-            g.Stop()
-            g.Stream = My.Resources.heart_one_beat
-            g.Play()
+            Sound.Stop()
+            Sound.Stream = My.Resources.heart_one_beat
+            Sound.Play()
         End If
         Switched = False
     End Sub
 
     Private Sub Form3_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         If Switched = True Then
-            g.Stop()
-            g.Stream = My.Resources.heart_one_beat
-            g.Play()
+            Sound.Stop()
+            Sound.Stream = My.Resources.heart_one_beat
+            Sound.Play()
         End If
 
 
@@ -66,9 +66,9 @@ Public Class Form3
 
     Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         PictureBox2.Visible = True
-        g.Stop()
-        g.Stream = My.Resources.electric2
-        g.Play()
+        Sound.Stop()
+        Sound.Stream = My.Resources.electric2
+        Sound.Play()
 
         ' Six frames alternate the two images, each waiting for a Timer2 tick, so frames come
         ' about 27 ms apart.
@@ -86,9 +86,9 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        g.Stream = My.Resources.neon_light
+        Sound.Stream = My.Resources.neon_light
         ' Blocks until the sound ends before hiding the other forms.
-        g.PlaySync()
+        Sound.PlaySync()
         Form1.Visible = False
         Form2.Visible = False
         Timer1.Interval = 1000

@@ -34,7 +34,7 @@ Public Module Ui
             Thread.Sleep(100)
             f = Application.OpenForms.OfType(Of dw_Theme_iPhone.Form3)().FirstOrDefault()
         Loop
-        f.Invoke(Sub() StartSound = Bytes(dw_Theme_iPhone.g.Stream))
+        f.Invoke(Sub() StartSound = Bytes(dw_Theme_iPhone.Sound.Stream))
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
                                                              f.Invoke(Sub() Quit(f))
                                                              t.Join(10000)
