@@ -2,7 +2,7 @@ Public Class Form3
     ''' <summary>
     ''' Starts True so the first closing frame needs no wait; each Timer2 tick sets it True again.
     ''' </summary>
-    Private tut As Boolean = True
+    Private frameDue As Boolean = True
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
         ' Set before hiding so Deactivate plays the switch sound.
         Switched = True
@@ -73,13 +73,13 @@ Public Class Form3
         ' Six frames alternate the two images, each waiting for a Timer2 tick, so frames come
         ' about 27 ms apart.
         For i As Integer = 0 To 5
-            Do While tut = False
+            Do While frameDue = False
                 Application.DoEvents()
             Loop
-            tut = False
+            frameDue = False
             Timer2.Interval = 27
             Timer2.Enabled = True
-            Dim t As Integer = ChangeImage(i)
+            ChangeImage(i)
             Application.DoEvents()
         Next
         Me.Visible = False
@@ -107,6 +107,6 @@ Public Class Form3
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        tut = True
+        frameDue = True
     End Sub
 End Class
