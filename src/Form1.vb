@@ -122,27 +122,26 @@ Public Class Form1
         End If
         pb.Value = 100
         If IO.Directory.Exists(strPath & "Icons") = True Then
-            Dim x As String() = IO.Directory.GetFiles(strPath & "Icons")
+            Dim files As String() = IO.Directory.GetFiles(strPath & "Icons")
             Dim intcounter As Integer
-            Dim lo As String
-            For intcounter = 0 To x.Length - 1
+            Dim rest As String
+            For intcounter = 0 To files.Length - 1
                 ' Named as Save names it, whichever separator GetFiles joined the name with.
-                x(intcounter) = strPath & "Icons\" & IO.Path.GetFileName(x(intcounter))
-                Dim ok As String = x.GetValue(intcounter)
-                lo = x.GetValue(intcounter)
+                files(intcounter) = strPath & "Icons\" & IO.Path.GetFileName(files(intcounter))
+                rest = files(intcounter)
                 ' A text compare is used, so ".PNG" matches as well. Files without ".png" in the
                 ' path are skipped in both lists.
-                If InStr(lo, ".png", CompareMethod.Text) > 0 Then
+                If InStr(rest, ".png", CompareMethod.Text) > 0 Then
                     ' The full path goes to ListBox1 and the bare name to ListBox2 in the loop
                     ' below. This keeps the pairing that Save depends on.
-                    ListBox1.Items.Add(x(intcounter))
+                    ListBox1.Items.Add(files(intcounter))
                     ' This strips one folder level per pass until no backslash is left. What
                     ' remains is cut before ".png", for example "C:\T\Icons\Mail.png" gives
                     ' "Mail".
-                    Do Until InStr(lo, "\", CompareMethod.Text) = 0
-                        lo = Mid(lo, InStr(lo, "\", CompareMethod.Text) + 1)
-                        If InStr(lo, "\", CompareMethod.Text) = 0 Then
-                            ListBox2.Items.Add(Mid(lo, 1, InStr(lo, ".png", CompareMethod.Text) - 1))
+                    Do Until InStr(rest, "\", CompareMethod.Text) = 0
+                        rest = Mid(rest, InStr(rest, "\", CompareMethod.Text) + 1)
+                        If InStr(rest, "\", CompareMethod.Text) = 0 Then
+                            ListBox2.Items.Add(Mid(rest, 1, InStr(rest, ".png", CompareMethod.Text) - 1))
                             Exit Do
                         End If
                     Loop
