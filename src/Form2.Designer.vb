@@ -44,22 +44,22 @@ Partial Class Form2
         Me.txtWIFI2 = New System.Windows.Forms.TextBox
         Me.Button3 = New System.Windows.Forms.Button
         Me.Label2 = New System.Windows.Forms.Label
-        Me.button = New System.Windows.Forms.Button
+        Me.butwifi2 = New System.Windows.Forms.Button
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
         Me.txtWIFI3 = New System.Windows.Forms.TextBox
         Me.Button5 = New System.Windows.Forms.Button
         Me.Label3 = New System.Windows.Forms.Label
-        Me.button54 = New System.Windows.Forms.Button
+        Me.butwifi3 = New System.Windows.Forms.Button
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
         Me.txtWIFI4 = New System.Windows.Forms.TextBox
         Me.Button7 = New System.Windows.Forms.Button
         Me.Label4 = New System.Windows.Forms.Label
-        Me.butt = New System.Windows.Forms.Button
+        Me.butwifi4 = New System.Windows.Forms.Button
         Me.PictureBox4 = New System.Windows.Forms.PictureBox
         Me.txtRing = New System.Windows.Forms.TextBox
         Me.Button9 = New System.Windows.Forms.Button
         Me.Label5 = New System.Windows.Forms.Label
-        Me.comman = New System.Windows.Forms.Button
+        Me.butring = New System.Windows.Forms.Button
         Me.PictureBox5 = New System.Windows.Forms.PictureBox
         Me.txtMute = New System.Windows.Forms.TextBox
         Me.Button11 = New System.Windows.Forms.Button
@@ -69,7 +69,7 @@ Partial Class Form2
         Me.txtSilent = New System.Windows.Forms.TextBox
         Me.Button13 = New System.Windows.Forms.Button
         Me.Label8 = New System.Windows.Forms.Label
-        Me.butsieltn = New System.Windows.Forms.Button
+        Me.butsilent = New System.Windows.Forms.Button
         Me.PictureBox7 = New System.Windows.Forms.PictureBox
         Me.txtSpeaker = New System.Windows.Forms.TextBox
         Me.Button15 = New System.Windows.Forms.Button
@@ -249,16 +249,16 @@ Partial Class Form2
         Me.Label2.TabIndex = 41
         Me.Label2.Text = "Wifi Signal 2 -  20 * 20"
         '
-        'button
+        'butwifi2
         '
-        Me.button.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.button.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.button.Location = New System.Drawing.Point(171, 109)
-        Me.button.Name = "button"
-        Me.button.Size = New System.Drawing.Size(113, 23)
-        Me.button.TabIndex = 40
-        Me.button.Text = "Change Image"
-        Me.button.UseVisualStyleBackColor = True
+        Me.butwifi2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.butwifi2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.butwifi2.Location = New System.Drawing.Point(171, 109)
+        Me.butwifi2.Name = "butwifi2"
+        Me.butwifi2.Size = New System.Drawing.Size(113, 23)
+        Me.butwifi2.TabIndex = 40
+        Me.butwifi2.Text = "Change Image"
+        Me.butwifi2.UseVisualStyleBackColor = True
         '
         'PictureBox2
         '
@@ -300,16 +300,16 @@ Partial Class Form2
         Me.Label3.TabIndex = 46
         Me.Label3.Text = "Wifi Signal 3 -  20 * 20"
         '
-        'button54
+        'butwifi3
         '
-        Me.button54.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.button54.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.button54.Location = New System.Drawing.Point(329, 109)
-        Me.button54.Name = "button54"
-        Me.button54.Size = New System.Drawing.Size(113, 23)
-        Me.button54.TabIndex = 45
-        Me.button54.Text = "Change Image"
-        Me.button54.UseVisualStyleBackColor = True
+        Me.butwifi3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.butwifi3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.butwifi3.Location = New System.Drawing.Point(329, 109)
+        Me.butwifi3.Name = "butwifi3"
+        Me.butwifi3.Size = New System.Drawing.Size(113, 23)
+        Me.butwifi3.TabIndex = 45
+        Me.butwifi3.Text = "Change Image"
+        Me.butwifi3.UseVisualStyleBackColor = True
         '
         'PictureBox3
         '
@@ -351,16 +351,16 @@ Partial Class Form2
         Me.Label4.TabIndex = 51
         Me.Label4.Text = "Wifi Signal 4 -  20 * 20"
         '
-        'butt
+        'butwifi4
         '
-        Me.butt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butt.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.butt.Location = New System.Drawing.Point(488, 109)
-        Me.butt.Name = "butt"
-        Me.butt.Size = New System.Drawing.Size(113, 23)
-        Me.butt.TabIndex = 50
-        Me.butt.Text = "Change Image"
-        Me.butt.UseVisualStyleBackColor = True
+        Me.butwifi4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.butwifi4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.butwifi4.Location = New System.Drawing.Point(488, 109)
+        Me.butwifi4.Name = "butwifi4"
+        Me.butwifi4.Size = New System.Drawing.Size(113, 23)
+        Me.butwifi4.TabIndex = 50
+        Me.butwifi4.Text = "Change Image"
+        Me.butwifi4.UseVisualStyleBackColor = True
         '
         'PictureBox4
         '
@@ -402,16 +402,16 @@ Partial Class Form2
         Me.Label5.TabIndex = 56
         Me.Label5.Text = "Ring 87 * 88"
         '
-        'comman
+        'butring
         '
-        Me.comman.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.comman.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.comman.Location = New System.Drawing.Point(16, 239)
-        Me.comman.Name = "comman"
-        Me.comman.Size = New System.Drawing.Size(113, 23)
-        Me.comman.TabIndex = 55
-        Me.comman.Text = "Change Image"
-        Me.comman.UseVisualStyleBackColor = True
+        Me.butring.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.butring.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.butring.Location = New System.Drawing.Point(16, 239)
+        Me.butring.Name = "butring"
+        Me.butring.Size = New System.Drawing.Size(113, 23)
+        Me.butring.TabIndex = 55
+        Me.butring.Text = "Change Image"
+        Me.butring.UseVisualStyleBackColor = True
         '
         'PictureBox5
         '
@@ -504,16 +504,16 @@ Partial Class Form2
         Me.Label8.TabIndex = 66
         Me.Label8.Text = "silent 87 * 88"
         '
-        'butsieltn
+        'butsilent
         '
-        Me.butsieltn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butsieltn.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.butsieltn.Location = New System.Drawing.Point(16, 355)
-        Me.butsieltn.Name = "butsieltn"
-        Me.butsieltn.Size = New System.Drawing.Size(113, 23)
-        Me.butsieltn.TabIndex = 65
-        Me.butsieltn.Text = "Change Image"
-        Me.butsieltn.UseVisualStyleBackColor = True
+        Me.butsilent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.butsilent.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.butsilent.Location = New System.Drawing.Point(16, 355)
+        Me.butsilent.Name = "butsilent"
+        Me.butsilent.Size = New System.Drawing.Size(113, 23)
+        Me.butsilent.TabIndex = 65
+        Me.butsilent.Text = "Change Image"
+        Me.butsilent.UseVisualStyleBackColor = True
         '
         'PictureBox7
         '
@@ -659,7 +659,7 @@ Partial Class Form2
         Me.Controls.Add(Me.txtSilent)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.butsieltn)
+        Me.Controls.Add(Me.butsilent)
         Me.Controls.Add(Me.PictureBox7)
         Me.Controls.Add(Me.txtMute)
         Me.Controls.Add(Me.Button11)
@@ -669,22 +669,22 @@ Partial Class Form2
         Me.Controls.Add(Me.txtRing)
         Me.Controls.Add(Me.Button9)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.comman)
+        Me.Controls.Add(Me.butring)
         Me.Controls.Add(Me.PictureBox5)
         Me.Controls.Add(Me.txtWIFI4)
         Me.Controls.Add(Me.Button7)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.butt)
+        Me.Controls.Add(Me.butwifi4)
         Me.Controls.Add(Me.PictureBox4)
         Me.Controls.Add(Me.txtWIFI3)
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.button54)
+        Me.Controls.Add(Me.butwifi3)
         Me.Controls.Add(Me.PictureBox3)
         Me.Controls.Add(Me.txtWIFI2)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.button)
+        Me.Controls.Add(Me.butwifi2)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.txtWIFI1)
         Me.Controls.Add(Me.Button2)
@@ -733,22 +733,22 @@ Partial Class Form2
     Friend WithEvents txtWIFI2 As System.Windows.Forms.TextBox
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents button As System.Windows.Forms.Button
+    Friend WithEvents butwifi2 As System.Windows.Forms.Button
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents txtWIFI3 As System.Windows.Forms.TextBox
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents button54 As System.Windows.Forms.Button
+    Friend WithEvents butwifi3 As System.Windows.Forms.Button
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents txtWIFI4 As System.Windows.Forms.TextBox
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents butt As System.Windows.Forms.Button
+    Friend WithEvents butwifi4 As System.Windows.Forms.Button
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents txtRing As System.Windows.Forms.TextBox
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents comman As System.Windows.Forms.Button
+    Friend WithEvents butring As System.Windows.Forms.Button
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents txtMute As System.Windows.Forms.TextBox
     Friend WithEvents Button11 As System.Windows.Forms.Button
@@ -758,7 +758,7 @@ Partial Class Form2
     Friend WithEvents txtSilent As System.Windows.Forms.TextBox
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents butsieltn As System.Windows.Forms.Button
+    Friend WithEvents butsilent As System.Windows.Forms.Button
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents txtSpeaker As System.Windows.Forms.TextBox
     Friend WithEvents Button15 As System.Windows.Forms.Button

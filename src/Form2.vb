@@ -58,7 +58,7 @@ Public Class Form2
         End With
     End Sub
 
-    Private Sub button_Click(sender As System.Object, e As System.EventArgs) Handles button.Click
+    Private Sub butwifi2_Click(sender As System.Object, e As System.EventArgs) Handles butwifi2.Click
         With OFD
             .Title = "Open a PNG 320*480"
             .FileName = ""
@@ -71,7 +71,7 @@ Public Class Form2
         End With
     End Sub
 
-    Private Sub button54_Click(sender As System.Object, e As System.EventArgs) Handles button54.Click
+    Private Sub butwifi3_Click(sender As System.Object, e As System.EventArgs) Handles butwifi3.Click
         With OFD
             .Title = "Open a PNG 320*92"
             .FileName = ""
@@ -84,7 +84,7 @@ Public Class Form2
         End With
     End Sub
 
-    Private Sub butt_Click(sender As System.Object, e As System.EventArgs) Handles butt.Click
+    Private Sub butwifi4_Click(sender As System.Object, e As System.EventArgs) Handles butwifi4.Click
         With OFD
             .Title = "Open a PNG 320*92"
             .FileName = ""
@@ -97,7 +97,7 @@ Public Class Form2
         End With
     End Sub
 
-    Private Sub comman_Click(sender As System.Object, e As System.EventArgs) Handles comman.Click
+    Private Sub butring_Click(sender As System.Object, e As System.EventArgs) Handles butring.Click
         With OFD
             .Title = "Open a PNG 320*92"
             .FileName = ""
@@ -123,7 +123,7 @@ Public Class Form2
         End With
     End Sub
 
-    Private Sub butsieltn_Click(sender As System.Object, e As System.EventArgs) Handles butsieltn.Click
+    Private Sub butsilent_Click(sender As System.Object, e As System.EventArgs) Handles butsilent.Click
         With OFD
             .Title = "Open a PNG 320*92"
             .FileName = ""

@@ -19,10 +19,10 @@ Public Class BundlesImagesTests
 
     ''' <summary>Wi-Fi 1 to 4, then ring, mute, silent and speaker.</summary>
     Private Function Slots() As (Change As Button, NoImage As Button, Picture As PictureBox, Path As TextBox)()
-        Return {(f.Button1, f.Button2, f.PictureBox1, f.txtWIFI1), (f.button, f.Button3, f.PictureBox2, f.txtWIFI2),
-                (f.button54, f.Button5, f.PictureBox3, f.txtWIFI3), (f.butt, f.Button7, f.PictureBox4, f.txtWIFI4),
-                (f.comman, f.Button9, f.PictureBox5, f.txtRing), (f.butmute, f.Button11, f.PictureBox6, f.txtMute),
-                (f.butsieltn, f.Button13, f.PictureBox7, f.txtSilent), (f.buttspeaker, f.Button15, f.PictureBox8, f.txtSpeaker)}
+        Return {(f.Button1, f.Button2, f.PictureBox1, f.txtWIFI1), (f.butwifi2, f.Button3, f.PictureBox2, f.txtWIFI2),
+                (f.butwifi3, f.Button5, f.PictureBox3, f.txtWIFI3), (f.butwifi4, f.Button7, f.PictureBox4, f.txtWIFI4),
+                (f.butring, f.Button9, f.PictureBox5, f.txtRing), (f.butmute, f.Button11, f.PictureBox6, f.txtMute),
+                (f.butsilent, f.Button13, f.PictureBox7, f.txtSilent), (f.buttspeaker, f.Button15, f.PictureBox8, f.txtSpeaker)}
     End Function
 
     ''' <summary>Add Image with the given number, or the one the prompt suggests, which it returns.</summary>
