@@ -179,7 +179,6 @@ Public Class Form2
             Sound.Play()
             fPath = .SelectedPath
             If Mid(fPath, Len(fPath), 1) <> "\" Then fPath = fPath & "\"
-            fPath = fPath
             'Bundles
             Directory.CreateDirectory(fPath & "Bundles")
             'com.apple.springboard
@@ -200,28 +199,28 @@ Public Class Form2
             ' This is an exact string comparison. A path to the same file that differs in case or
             ' separators counts as a different file.
             If txtWIFI1.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png" Then
-                File.Copy((txtWIFI1.Text), fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png")
+                File.Copy(txtWIFI1.Text, fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png.bak") Else failed = failed Or txtWIFI1.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_0_AirPort.png")
             PB.Value = 10
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak")
             If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png" Then
-                File.Copy((txtWIFI2.Text), fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png")
+                File.Copy(txtWIFI2.Text, fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak") Else failed = failed Or txtWIFI2.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_1_AirPort.png")
             PB.Value = 15
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak")
             If txtWIFI3.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png" Then
-                File.Copy((txtWIFI3.Text), fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png")
+                File.Copy(txtWIFI3.Text, fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak") Else failed = failed Or txtWIFI3.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_2_AirPort.png")
             PB.Value = 20
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak")
             If txtWIFI4.Text <> fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png" Then
-                File.Copy((txtWIFI4.Text), fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png")
+                File.Copy(txtWIFI4.Text, fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak") Else failed = failed Or txtWIFI4.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "Default_3_AirPort.png")
@@ -232,7 +231,7 @@ Public Class Form2
             ' After a Load, txtWIFI1 names Default_0_AirPort.png, which never equals an FSO
             ' target, so the FSO files are always rewritten from the Wi-Fi images.
             If txtWIFI1.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png" Then
-                File.Copy((txtWIFI1.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
+                File.Copy(txtWIFI1.Text, fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak") Else failed = failed Or txtWIFI1.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
@@ -241,21 +240,21 @@ Public Class Form2
             ' fourth.
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak")
             If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png" Then
-                File.Copy((txtWIFI2.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
+                File.Copy(txtWIFI2.Text, fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak") Else failed = failed Or txtWIFI2.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
             PB.Value = 30
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak")
             If txtWIFI3.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png" Then
-                File.Copy((txtWIFI3.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
+                File.Copy(txtWIFI3.Text, fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak") Else failed = failed Or txtWIFI3.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_2_AirPort.png")
             PB.Value = 40
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak")
             If txtWIFI4.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png" Then
-                File.Copy((txtWIFI4.Text), fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png")
+                File.Copy(txtWIFI4.Text, fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak") Else failed = failed Or txtWIFI4.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_3_AirPort.png")
@@ -264,7 +263,7 @@ Public Class Form2
             'ring
             File.Move(fPath & "Bundles\com.apple.springboard\" & "ring.png", fPath & "Bundles\com.apple.springboard\" & "ring.png.bak")
             If txtRing.Text <> fPath & "Bundles\com.apple.springboard\" & "ring.png" Then
-                File.Copy((txtRing.Text), fPath & "Bundles\com.apple.springboard\" & "ring.png")
+                File.Copy(txtRing.Text, fPath & "Bundles\com.apple.springboard\" & "ring.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "ring.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "ring.png.bak") Else failed = failed Or txtRing.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "ring.png.bak", fPath & "Bundles\com.apple.springboard\" & "ring.png")
@@ -273,7 +272,7 @@ Public Class Form2
             'mute
             File.Move(fPath & "Bundles\com.apple.springboard\" & "mute.png", fPath & "Bundles\com.apple.springboard\" & "mute.png.bak")
             If txtMute.Text <> fPath & "Bundles\com.apple.springboard\" & "mute.png" Then
-                File.Copy((txtMute.Text), fPath & "Bundles\com.apple.springboard\" & "mute.png")
+                File.Copy(txtMute.Text, fPath & "Bundles\com.apple.springboard\" & "mute.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "mute.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "mute.png.bak") Else failed = failed Or txtMute.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "mute.png.bak", fPath & "Bundles\com.apple.springboard\" & "mute.png")
@@ -282,7 +281,7 @@ Public Class Form2
             'silent
             File.Move(fPath & "Bundles\com.apple.springboard\" & "silent.png", fPath & "Bundles\com.apple.springboard\" & "silent.png.bak")
             If txtSilent.Text <> fPath & "Bundles\com.apple.springboard\" & "silent.png" Then
-                File.Copy((txtSilent.Text), fPath & "Bundles\com.apple.springboard\" & "silent.png")
+                File.Copy(txtSilent.Text, fPath & "Bundles\com.apple.springboard\" & "silent.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "silent.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "silent.png.bak") Else failed = failed Or txtSilent.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "silent.png.bak", fPath & "Bundles\com.apple.springboard\" & "silent.png")
@@ -291,7 +290,7 @@ Public Class Form2
             'speaker
             File.Move(fPath & "Bundles\com.apple.springboard\" & "speaker.png", fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak")
             If txtSpeaker.Text <> fPath & "Bundles\com.apple.springboard\" & "speaker.png" Then
-                File.Copy((txtSpeaker.Text), fPath & "Bundles\com.apple.springboard\" & "speaker.png")
+                File.Copy(txtSpeaker.Text, fPath & "Bundles\com.apple.springboard\" & "speaker.png")
                 If File.Exists(fPath & "Bundles\com.apple.springboard\" & "speaker.png") Then File.Delete(fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak") Else failed = failed Or txtSpeaker.Text <> ""
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "speaker.png.bak", fPath & "Bundles\com.apple.springboard\" & "speaker.png")
@@ -332,7 +331,7 @@ Public Class Form2
             ' folder's entries.
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
-            Dim dir() As String
+            Dim files() As String
             fPath = .SelectedPath
             PB.Value = 20
             If Mid(fPath, Len(fPath), 1) <> "\" Then fPath = fPath & "\"
@@ -378,24 +377,24 @@ Public Class Form2
                 txtSpeaker.Text = fPath & "Bundles\com.apple.springboard\speaker.png"
             End If
             PB.Value = 100
-            dir = Directory.GetFiles(fPath & "Bundles\com.apple.springboard")
-            For i As Integer = 0 To dir.Length - 1
+            files = Directory.GetFiles(fPath & "Bundles\com.apple.springboard")
+            For i As Integer = 0 To files.Length - 1
                 ' Named as Save names it, whichever separator GetFiles joined the name with.
-                dir(i) = fPath & "Bundles\com.apple.springboard\" & Path.GetFileName(dir(i))
+                files(i) = fPath & "Bundles\com.apple.springboard\" & Path.GetFileName(files(i))
                 ' CompareMethod.Text makes the match case-insensitive, so "batterybg" and ".PNG"
                 ' match too.
-                If InStr(dir(i), "BatteryBG", CompareMethod.Text) > 0 Then
-                    Dim tt As String = dir(i)
-                    If InStr(tt, ".png", CompareMethod.Text) > 0 Then
-                        ListBox1.Items.Add(dir(i))
+                If InStr(files(i), "BatteryBG", CompareMethod.Text) > 0 Then
+                    Dim rest As String = files(i)
+                    If InStr(rest, ".png", CompareMethod.Text) > 0 Then
+                        ListBox1.Items.Add(files(i))
                         ' Strips everything up to each backslash until only the file name is left,
                         ' then cuts it before ".png". For example,
                         ' "C:\T\Bundles\com.apple.springboard\BatteryBG_3.png" becomes
                         ' "BatteryBG_3", the same form that Add Image builds.
-                        While (InStr(tt, "\", CompareMethod.Text) > 0)
-                            tt = Mid(tt, InStr(tt, "\", CompareMethod.Text) + 1)
-                            If InStr(tt, "\", CompareMethod.Text) = 0 Then
-                                ListBox2.Items.Add(Mid(tt, 1, InStr(tt, ".png", CompareMethod.Text) - 1))
+                        While (InStr(rest, "\", CompareMethod.Text) > 0)
+                            rest = Mid(rest, InStr(rest, "\", CompareMethod.Text) + 1)
+                            If InStr(rest, "\", CompareMethod.Text) = 0 Then
+                                ListBox2.Items.Add(Mid(rest, 1, InStr(rest, ".png", CompareMethod.Text) - 1))
                                 Exit While
                             End If
                         End While
