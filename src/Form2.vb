@@ -236,8 +236,8 @@ Public Class Form2
             End If
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png.bak", fPath & "Bundles\com.apple.springboard\" & "FSO_0_AirPort.png")
             PB.Value = 29
-            ' FSO_N takes Wi-Fi image N+1, like Default_N: FSO_1 the second, FSO_2 the third and FSO_3 the
-            ' fourth.
+            ' FSO_N takes Wi-Fi image N+1, like Default_N: FSO_1 the second, FSO_2 the third
+            ' and FSO_3 the fourth.
             File.Move(fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png", fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png.bak")
             If txtWIFI2.Text <> fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png" Then
                 File.Copy(txtWIFI2.Text, fPath & "Bundles\com.apple.springboard\" & "FSO_1_AirPort.png")
